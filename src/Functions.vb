@@ -158,6 +158,7 @@ Module Functions
         End If
         Dim isongnum As Integer
         isongnum = curPlayList.count
+        iWhichTrackNum = 0
         ' Playlists under 250 tracks get every index 0..count-1 in shuffled order, and larger ones
         ' get 100 distinct indices. For example, 40 tracks yield all 40, and 1000 tracks yield 100
         ' of the 1000.
@@ -290,7 +291,7 @@ Module Functions
         Dim track As IWMPMedia
         ' Walks the shuffled indices in a circle and wraps to 0 after the last one, so every drawn
         ' track comes up before any repeats. Tracks whose file no longer exists are passed over.
-        ' iWhichTrackNum keeps the place between calls.
+        ' iWhichTrackNum keeps the place between calls; CreatePlayList starts it again at 0.
         Do
             track = curPlayList.Item(iTrackNum(iWhichTrackNum))
             iWhichTrackNum += 1

@@ -88,8 +88,8 @@ Public Class frmAddChangePlayers
                 ' same positions.
                 .Location = New System.Drawing.Point(Me.mceTextPlayer.Left, Top + (controlheight * (i - 2)))
                 .MCELabelButtonCaption = sPlayers(i).ToString
-                ' Suffixes here run from 1, one per index in sPlayers.
-                .Name = "mcePlayer" & i
+                ' Suffixes run from 0, as in AddPlayer, so the remove button of index i ends in i - 1.
+                .Name = "mcePlayer" & (i - 1)
                 .Size = New System.Drawing.Size(Me.mceTextPlayer.Width, 44)
                 .Visible = True
             End With
@@ -101,8 +101,8 @@ Public Class frmAddChangePlayers
             With mceChangePlayer
                 .Location = New System.Drawing.Point(Me.mceAddPlayer.Left, Top + (controlheight * (i - 2)))
                 .MCEButtonClass = _10feetcontrols.MCEButton.MCEButtonType.ButtonRemove
-                .Name = "mcePlayerRemove" & i
-                .Tag = "mcePlayerRemove" & i
+                .Name = "mcePlayerRemove" & (i - 1)
+                .Tag = "mcePlayerRemove" & (i - 1)
                 .Size = New System.Drawing.Size(51, 44)
                 .Visible = True
             End With
