@@ -133,6 +133,8 @@ Public Class frmMain
         Player.settings.volume = 100
 
         StartGame()
+        ' Under Mono a dialog that hides itself instead of closing leaves this form disabled.
+        Me.Enabled = True
         fBackground.Hide()
         Me.BringToFront()
         ' Reloaded after the round so the list matches the Scores table again.

@@ -54,6 +54,7 @@ Namespace Global._10feetcontrols
     ''' the digits and Ctrl+Shift+S (Stop). Other messages are left to the form.
     ''' </summary>
     Public Class MCERemote
+        Implements IMessageFilter
         ''' <summary>
         ''' The remote's select key; a mouse-style click on the focused control.
         ''' </summary>
@@ -65,11 +66,20 @@ Namespace Global._10feetcontrols
         Private _handle As IntPtr = IntPtr.Zero
 
         ''' <summary>
-        ''' Nothing is raised before the window's handle is given.
+        ''' Nothing is raised before the window's handle is given. From then on the remote also
+        ''' hears the keys of that window's controls while the program pumps messages itself
+        ''' (Application.DoEvents), where no ProcessCmdKey runs.
         ''' </summary>
         Public Sub Initialize(ByVal Handle As IntPtr)
             _handle = Handle
+            Application.AddMessageFilter(Me)
         End Sub
+
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Dim target As Control = Control.FromChildHandle(m.HWnd)
+            If target Is Nothing OrElse target.TopLevelControl Is Nothing OrElse target.TopLevelControl.Handle <> _handle Then Return False
+            Return WndProcHandler(m)
+        End Function
 
         ''' <summary>
         ''' Returns True when the message was a remote key and ButtonPressed was raised for it.
