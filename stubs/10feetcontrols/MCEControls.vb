@@ -109,12 +109,10 @@ Namespace Global._10feetcontrols
     End Class
 
     ''' <summary>
-    ''' A focusable caption button; a click, or InvokeMCEClick from the remote, raises MCEClick.
+    ''' A focusable caption button.
     ''' </summary>
     Public Class MCELabelButton
-        Inherits Button
-
-        Public Event MCEClick(ByVal sender As Object, ByVal e As EventArgs)
+        Inherits MCEClickButton
 
         Public Property MCELabelButtonCaption() As String
             Get
@@ -138,20 +136,6 @@ Namespace Global._10feetcontrols
         ''' The enforced look of the real control; kept, not drawn.
         ''' </summary>
         Public Property MCELabelButtonEnforced() As Boolean
-
-        Public Sub InvokeMCEClick()
-            If Enabled Then RaiseEvent MCEClick(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub OnClick(ByVal e As EventArgs)
-            MyBase.OnClick(e)
-            InvokeMCEClick()
-        End Sub
-
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If Focused Then MCELabel.DrawFocus(e.Graphics, ClientRectangle)
-        End Sub
     End Class
 
     ''' <summary>
@@ -169,18 +153,40 @@ Namespace Global._10feetcontrols
             End Set
         End Property
 
-        Friend Shared Sub DrawFocus(ByVal g As Graphics, ByVal r As Rectangle)
-            Using p As New Pen(Color.Orange, 4)
-                g.DrawRectangle(p, r.X + 2, r.Y + 2, r.Width - 5, r.Height - 5)
+    End Class
+
+    ''' <summary>
+    ''' What both buttons share: a click, or InvokeMCEClick from the remote, raises MCEClick, and
+    ''' the focused one is framed.
+    ''' </summary>
+    Public MustInherit Class MCEClickButton
+        Inherits Button
+
+        Public Event MCEClick(ByVal sender As Object, ByVal e As EventArgs)
+
+        Public Sub InvokeMCEClick()
+            If Enabled Then RaiseEvent MCEClick(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            MyBase.OnClick(e)
+            InvokeMCEClick()
+        End Sub
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Not Focused Then Exit Sub
+            Using frame As New Pen(Color.Orange, 4)
+                e.Graphics.DrawRectangle(frame, 2, 2, Width - 5, Height - 5)
             End Using
         End Sub
     End Class
 
     ''' <summary>
-    ''' A small symbol button (exit, remove, up, down, next, previous) that raises MCEClick.
+    ''' A small symbol button: exit, remove, up, down, next, previous.
     ''' </summary>
     Public Class MCEButton
-        Inherits Button
+        Inherits MCEClickButton
 
         Public Enum MCEButtonType
             [Exit]
@@ -197,8 +203,6 @@ Namespace Global._10feetcontrols
 
         Private Shared ReadOnly Symbols() As String = {"X", "-", "▲", "▼", "▲", "▼", ">", "<", "▲", "▼"}
         Private _class As MCEButtonType
-
-        Public Event MCEClick(ByVal sender As Object, ByVal e As EventArgs)
 
         Public Property MCEButtonClass() As MCEButtonType
             Get
@@ -221,20 +225,6 @@ Namespace Global._10feetcontrols
 
         Public Property MCEButtonSelected() As Boolean
         Public Property MCEButtonChecked() As Boolean
-
-        Public Sub InvokeMCEClick()
-            If Enabled Then RaiseEvent MCEClick(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub OnClick(ByVal e As EventArgs)
-            MyBase.OnClick(e)
-            InvokeMCEClick()
-        End Sub
-
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If Focused Then MCELabel.DrawFocus(e.Graphics, ClientRectangle)
-        End Sub
     End Class
 
 End Namespace

@@ -257,6 +257,7 @@ Namespace Global.WMPLib
 
         Public ReadOnly Property playState() As WMPPlayState
             Get
+                ' Reading the position stops a track that has reached its end.
                 Dim position As Double = controls.currentPosition
                 Return controls.State
             End Get
