@@ -152,7 +152,6 @@ Namespace Global._10feetcontrols
                 Text = value
             End Set
         End Property
-
     End Class
 
     ''' <summary>
