@@ -24,25 +24,26 @@ Class AlbumArt
         Dim sAlbumTitle As String = ""
 
         i = 1
-        ' And binds tighter than Or. The loop ends when art exists, the title is 5 to 16
-        ' characters or the artist is 3 to 16, so the art may still be empty. Exceptions inside
-        ' are swallowed.
+        ' The loop ends when art exists and the album title is 5 to 16 characters or the artist
+        ' is 3 to 16, or after one walk through the playlist (i counts the picks); only then is
+        ' the art empty, and an empty path is not recorded. Exceptions inside are swallowed.
         Do
             Try
                 Do
                     oTrack = GetTrack()
                     sArtistName = oTrack.getItemInfo("WM/AlbumArtist")
-                    sAlbumTitle = oTrack.getItemInfo("Title")
+                    sAlbumTitle = oTrack.getItemInfo("WM/AlbumTitle")
                 Loop While sArtistName.ToLower.StartsWith("various artists") Or sAlbumTitle.ToLower.StartsWith("various artists")
             Catch ex As Exception
             End Try
-        Loop Until GetAlbumArt(oTrack.sourceURL, oTrack.getItemInfo("WM/WMCollectionID")) <> "" Or sAlbumTitle.Length <= 16 And sAlbumTitle.Length >= 5 Or sArtistName.Length <= 16 And sArtistName.Length >= 3
+            i += 1
+        Loop Until GetAlbumArt(oTrack.sourceURL, oTrack.getItemInfo("WM/WMCollectionID")) <> "" And (sAlbumTitle.Length <= 16 And sAlbumTitle.Length >= 5 Or sArtistName.Length <= 16 And sArtistName.Length >= 3) Or i > iTrackNum.Length
         sAlbumArtURL = GetAlbumArt(oTrack.sourceURL, oTrack.getItemInfo("WM/WMCollectionID"))
         mFoundMedia = oTrack
         If sDuplicates.Contains(sAlbumArtURL) Then
             sAlbumArtURL = ""
             GetRandomAlbumArt()
-        Else
+        ElseIf sAlbumArtURL <> "" Then
             sDuplicates.Add(sAlbumArtURL)
         End If
 

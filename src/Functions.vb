@@ -72,8 +72,12 @@ Module Functions
         Dim selMedia As IWMPMedia = Nothing
         bStopNow = False
 
+        Dim iTries As Integer = 0
         If bShort = True Then
             Do
+                ' One walk through the shuffled playlist finds no usable track: give up.
+                iTries += 1
+                If iTries > iTrackNum.Length Then Throw New Exception("No track of the playlist can be played")
                 Try
                     selMedia = GetTrack()
                     sSourceURL = selMedia.sourceURL
@@ -86,6 +90,8 @@ Module Functions
             Loop Until Not scurrentSongArtist = "Various Artists" And sCurrentSongTitle.Length < 20
         Else
             Do
+                iTries += 1
+                If iTries > iTrackNum.Length Then Throw New Exception("No track of the playlist can be played")
                 Try
                     selMedia = GetTrack()
                     sSourceURL = selMedia.sourceURL
@@ -105,9 +111,13 @@ Module Functions
         bStopNow = False
 
         ' Tracks by "Various Artists", and tracks whose details throw, are skipped. In short mode
-        ' the stripped title must also be under 20 characters.
+        ' the stripped title must also be under 20 characters. With no such track it throws.
+        Dim iTries As Integer = 0
         If bShort = True Then
             Do
+                ' One walk through the shuffled playlist finds no usable track: give up.
+                iTries += 1
+                If iTries > iTrackNum.Length Then Throw New Exception("No track of the playlist can be played")
                 Try
                     selMedia = GetTrack()
                     sSourceURL = selMedia.sourceURL
@@ -120,6 +130,8 @@ Module Functions
             Loop Until Not scurrentSongArtist = "Various Artists" And sCurrentSongTitle.Length < 20
         Else
             Do
+                iTries += 1
+                If iTries > iTrackNum.Length Then Throw New Exception("No track of the playlist can be played")
                 Try
                     selMedia = GetTrack()
                     sSourceURL = selMedia.sourceURL
@@ -136,12 +148,14 @@ Module Functions
         Player.URL = sSourceURL
         ' The track plays muted and is paused as soon as WMP reports playing, so it is loaded and
         ' can be seeked without being heard. Volume returns to 100 only after the seek to 0.03
-        ' seconds.
+        ' seconds. A track that is not playing after five seconds cannot be played, and it throws.
         Player.settings.volume = 0
         Player.controls.play()
-        Do While Not Player.playState = WMPLib.WMPPlayState.wmppsPlaying
+        Dim dateGiveUp As Date = Now.AddSeconds(5)
+        Do While Not Player.playState = WMPLib.WMPPlayState.wmppsPlaying And Now < dateGiveUp
             Application.DoEvents()
         Loop
+        If Not Player.playState = WMPLib.WMPPlayState.wmppsPlaying Then Throw New Exception("Could not play " & sSourceURL)
         Player.controls.pause()
 
         Player.controls.currentPosition = 0.03
@@ -291,13 +305,17 @@ Module Functions
         Dim track As IWMPMedia
         ' Walks the shuffled indices in a circle and wraps to 0 after the last one, so every drawn
         ' track comes up before any repeats. Tracks whose file no longer exists are passed over.
-        ' iWhichTrackNum keeps the place between calls; CreatePlayList starts it again at 0.
+        ' iWhichTrackNum keeps the place between calls; CreatePlayList starts it again at 0. A
+        ' whole circle without a file throws.
+        Dim iTries As Integer = 0
         Do
             track = curPlayList.Item(iTrackNum(iWhichTrackNum))
             iWhichTrackNum += 1
             If iWhichTrackNum > iTrackNum.GetUpperBound(0) Then
                 iWhichTrackNum = 0
             End If
+            iTries += 1
+            If iTries > iTrackNum.Length Then Throw New FileNotFoundException("No track of the playlist is a file here")
         Loop Until File.Exists(track.sourceURL)
         Return track
     End Function
@@ -439,8 +457,13 @@ Module Functions
             Exit Sub
         End If
         sMatch = "*"
+        ' Bracketed, the pattern characters ? # * [ match only themselves.
         For k = 1 To iLen
-            sMatch = sMatch & Mid(strIn, k, 1) & "*"
+            If InStr("?#*[", Mid(strIn, k, 1)) > 0 Then
+                sMatch = sMatch & "[" & Mid(strIn, k, 1) & "]*"
+            Else
+                sMatch = sMatch & Mid(strIn, k, 1) & "*"
+            End If
         Next
         If strCompare Like sMatch Then
             If iLen > TopMatch Then

@@ -185,6 +185,11 @@ Public Class frmAddChangePlayers
     Private Sub frmAddChangePlayers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Redraws players already in sPlayers, so reopening the screen shows the current list.
         AddExistingPlayers()
+        ' As in AddPlayer, four players leave no room for another.
+        If iPlayerCount = 4 Then
+            mceTextPlayer.Visible = False
+            mceAddPlayer.Visible = False
+        End If
         'controls dont support DEFAULT
         'so set default on form load to be the player text box
         _objMCEFocusControl = mceTextPlayer

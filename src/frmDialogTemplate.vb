@@ -47,7 +47,7 @@ Public Class frmDialogTemplate
             msg = Nothing
             Return True
         Else
-            MyBase.ProcessCmdKey(msg, keyData)
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
     End Function
 

@@ -36,6 +36,7 @@ Public Class frmMain
 
         If Not File.Exists(strAppData) Then
             Try
+                Directory.CreateDirectory(Path.GetDirectoryName(strAppData))
                 File.Copy(sPath, strAppData)
             Catch ex As Exception
                 MsgBox("Could not create hi-score database")

@@ -50,7 +50,7 @@ Public Class frmTemplate
             ' Returning True marks the key as handled so the form does not process it further.
             Return True
         Else
-            MyBase.ProcessCmdKey(msg, keyData)
+            Return MyBase.ProcessCmdKey(msg, keyData)
         End If
 
     End Function
@@ -108,12 +108,13 @@ Public Class frmTemplate
     Private Sub frmTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Initializes the MCERemote class
         MceRemote1.Initialize(Me.Handle)
+        tKeyTimeOut.SynchronizingObject = Me
         AddHandler tKeyTimeOut.Elapsed, AddressOf AlphabetInputExpired
     End Sub
 
     ''' <summary>
-    ''' Without a SynchronizingObject, System.Timers.Timer raises Elapsed on a thread-pool thread,
-    ''' so the textbox may only be touched through SetText.
+    ''' The form is the timer's SynchronizingObject, so Elapsed runs on the form's thread and the
+    ''' cycle is not reset in the middle of a key press.
     ''' </summary>
     Public Sub AlphabetInputExpired(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)
         tKeyTimeOut.Stop()

@@ -197,8 +197,12 @@ Namespace Global.WMPLib
             End Set
         End Property
 
+        ''' <summary>
+        ''' An empty file holds nothing to play: the state stays as it was.
+        ''' </summary>
         Public Sub play()
             If _player.currentMedia Is Nothing Or State = WMPPlayState.wmppsPlaying Then Exit Sub
+            If File.Exists(_player.URL) AndAlso New FileInfo(_player.URL).Length = 0 Then Exit Sub
             _since = DateTime.Now
             State = WMPPlayState.wmppsPlaying
         End Sub
