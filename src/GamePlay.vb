@@ -259,6 +259,7 @@ Module GamePlay
         ' again.
         sAnswerExtraInfo = ""
         fPlayersReady.ShowDialog()
+        fPlayersReady.Dispose()
     End Sub
     Sub PlaySample(Optional ByVal iDuration As Double = 10, Optional ByVal iReset As Boolean = False)
         bStopNow = False
@@ -333,7 +334,12 @@ Module GamePlay
     Sub BonusGame(Optional ByVal bFinishNow As Boolean = False)
 
         If bGameCover Then
-            GameAlbumCover(bFinishNow)
+            ' If no cover image is found, fall back to the word game.
+            If Not (GameAlbumCover(bFinishNow)) Then
+                bWordGame = True
+                bGameCover = False
+                GameLettersMixedUp(bFinishNow)
+            End If
         Else
             If bWordGame Then
                 GameLettersMixedUp(bFinishNow)
@@ -472,7 +478,7 @@ Module GamePlay
         If iSpeedFactor > 0 Then
             sAnswerExtraInfo = "Too fast by " & iSpeedFactor.ToString & "%"
         ElseIf iSpeedFactor < 0 Then
-            sAnswerExtraInfo = "Too slow by " & iSpeedFactor.ToString & "%"
+            sAnswerExtraInfo = "Too slow by " & (-iSpeedFactor).ToString & "%"
         Else
             sAnswerExtraInfo = "Exactly correct!"
         End If

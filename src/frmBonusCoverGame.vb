@@ -93,6 +93,9 @@ Public Class frmBonusCoverGame
         ' Lets the wait message paint before the cover and tags are read.
         Application.DoEvents()
         Application.DoEvents()
+        ' Nothing of an earlier round on this form stays in use.
+        bMediaFound = False
+        sCoverAnswer = ""
         Try
             If AlbumArtURL <> "" Then
                 bMediaFound = True
@@ -159,10 +162,11 @@ Public Class frmBonusCoverGame
         If curHighlightedLabel IsNot Nothing Then
             curHighlightedLabel.BackColor = Me.BackColor
         End If
+        ' With every tile open there is none left to move to.
+        If SquaresLeft = 0 Then Exit Sub
         If bFinishNow = True Then
             Randomize()
-            ' Picks a random closed tile. At least one tile must still be closed for this loop to
-            ' end.
+            ' Picks a random closed tile; SquaresLeft above makes sure one is left.
             Do
                 curSquare = Int(Rnd() * 16) + 1
             Loop Until bSquares(curSquare) = True
@@ -183,7 +187,7 @@ Public Class frmBonusCoverGame
             If bMediaFound = True Then
                 curHighlightedLabel.Visible = False
             Else
-                curHighlightedLabel.Text = sCoverAnswer.Substring(curSquare - 1, 1)
+                curHighlightedLabel.Text = Mid(sCoverAnswer, curSquare, 1)
             End If
             SquaresLeft = SquaresLeft - 1
             ' Each automatic reveal costs 2 points, with a floor of 2. For example, 25 would fall
@@ -203,8 +207,8 @@ Public Class frmBonusCoverGame
         If bMediaFound = True Then
             curHighlightedLabel.Visible = False
         Else
-            ' Without artwork, square n shows character n - 1 of the answer text.
-            curHighlightedLabel.Text = sCoverAnswer.Substring(curSquare - 1, 1)
+            ' Without artwork, square n shows character n of the answer text, if it has one.
+            curHighlightedLabel.Text = Mid(sCoverAnswer, curSquare, 1)
         End If
         SquaresLeft = SquaresLeft - 1
         ' A stopped tile costs 2 points, with a floor of 10. The first stop gives 25 - 2 = 23.
@@ -301,9 +305,10 @@ Public Class frmBonusCoverGame
                 Application.DoEvents()
             Loop
         End If
-        ' Forces a full reset on the next Load.
+        ' Forces a full reset on the next Load, and the next guess is heard again.
         bFormloaded = False
         bReset = True
+        mbMyFlag = False
         HideBonusGame()
     End Sub
     Public Sub ShowFullPic()
@@ -313,7 +318,7 @@ Public Class frmBonusCoverGame
         Else
             For i As Integer = 1 To 16
                 curHighlightedLabel = CType(GetControlByName("lblCover" & i.ToString), Label)
-                curHighlightedLabel.Text = sCoverAnswer.Substring(i - 1, 1)
+                curHighlightedLabel.Text = Mid(sCoverAnswer, i, 1)
             Next
         End If
     End Sub

@@ -232,6 +232,7 @@ Public Class frmGameLetters
             ' Every character has been revealed, so end the round.
             LetterTimer.Stop()
             TimedClose()
+            Exit Sub
 
         End If
 
@@ -305,6 +306,7 @@ Public Class frmGameLetters
         Dim dateTargetTime As DateTime = Now.AddSeconds(1)
 
         mcebtnShow.Visible = False
+        Player2.controls.stop()
         GamePlay.PlaySampleUntimed(False)
 
         ' Wait one second while still pumping messages so the form keeps painting.

@@ -87,7 +87,8 @@ Public Class frmGameSpeedFix
 
         iNewSpeed = Player.settings.rate - 0.03
 
-        If iNewSpeed >= 0.97 And iNewSpeed < 1.03 Then
+        ' As in SpeedUp one step away from normal leaves it: 1 less 0.03 stays 0.97.
+        If iNewSpeed > 0.97 And iNewSpeed < 1.03 Then
             iNewSpeed = 1
         End If
 

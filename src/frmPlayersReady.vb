@@ -108,7 +108,8 @@ Public Class frmPlayersReady
             timerPlayerReady.Start()
         Catch ex As Exception
             Application.DoEvents()
-            GetNewSong()
+            ' The next tick tries again, so the screen stays usable while no song can be loaded.
+            timerPlayerReady.Start()
         End Try
     End Sub
 

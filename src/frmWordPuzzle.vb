@@ -215,6 +215,8 @@ Public Class frmWordPuzzle
                 End While
 
                 HideBonusGame()
+                ' The round is over: the highlight does not start again.
+                Exit Sub
             End If
         Else
             Me.BonusScore = CalculatePoints()
@@ -463,7 +465,8 @@ Public Class frmWordPuzzle
     End Sub
 
     Private Sub mcebtnGuess_MCEClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mcebtnGuess.MCEClick
-        ' bCalled is never cleared, so the body runs at most once for this form instance.
+        ' bCalled keeps a second press out while this one waits for the answer; it is cleared at
+        ' the end, so a later round on the same form can be answered.
         Static bCalled As Boolean
         If bCalled Then GoTo DoubleCall
         bCalled = True
@@ -550,6 +553,7 @@ Public Class frmWordPuzzle
         bFormLoaded = False
         bReset = True
         HideBonusGame()
+        bCalled = False
 DoubleCall:
     End Sub
 
@@ -598,6 +602,7 @@ DoubleCall:
             c = Me.Controls(i)
             If c.Name.ToLower.StartsWith("letter") Then
                 Me.Controls.Remove(c)
+                c.Dispose()
                 Application.DoEvents()
             End If
         Next
