@@ -10,7 +10,22 @@ Public Class JobTests
 
     <Fact>
     Public Sub StartListsHiScoresHighestFirstAndLoopsTheSample()
-        Dim main As frmMain = StartMain()
+        ' The first start makes the folder that holds the hi-score database.
+        Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "AV Soft")
+        Dim kept As String = folder & ".kept-by-tests"
+        If IO.Directory.Exists(folder) Then IO.Directory.Move(folder, kept)
+        Dim main As frmMain
+        Try
+            Using Watchdog(30)
+                main = StartMain()
+            End Using
+            Assert.True(IO.File.Exists(IO.Path.Combine(folder, "CalleVo.mdb")))
+        Finally
+            If IO.Directory.Exists(kept) Then
+                IO.Directory.Delete(folder, True)
+                IO.Directory.Move(kept, folder)
+            End If
+        End Try
         Query("INSERT INTO Scores (Name, Score) VALUES (?, ?), (?, ?)", "TopTest", 99999, "LowTest", -99999)
         Try
             main.LoadHiScores()
@@ -128,6 +143,15 @@ Public Class JobTests
         Assert.Equal("Ba", sPlayers(1))
         PressKey(players.mceTextPlayer, Keys.Back)
         Assert.False(players.Visible)
+
+        ' A key that is not the remote's goes on to the dialog's own shortcuts.
+        Dim pause As New frmPause
+        Dim menuClicks As Integer = 0
+        pause.ContextMenu = New ContextMenu({New MenuItem("Quit", Sub() menuClicks += 1, Shortcut.F2)})
+        pause.Show()
+        Dim message As Message = Message.Create(pause.mcebtnContinue.Handle, &H100, New IntPtr(CInt(Keys.F2)), IntPtr.Zero)
+        Assert.True(pause.mcebtnContinue.PreProcessMessage(message))
+        Assert.Equal(1, menuClicks)
     End Sub
 
     <Fact>

@@ -139,6 +139,90 @@ Public Class RuleTests
         IO.File.WriteAllBytes(IO.Path.Combine(folder, "AlbumArt_generic_Large.jpg"), New Byte(CInt(_callevo.My.MySettings.Default.GenericAlbumArtSize) - 1) {})
         Assert.Equal("", art.GetAlbumArt(IO.Path.Combine(folder, "t00.wav"), "generic"))
         Assert.Equal("", art.GetAlbumArt(IO.Path.Combine(folder, "t00.wav"), "none"))
+
+        ' A track without art is passed over while the playlist has art.
+        Dim list As New IWMPPlaylist
+        list.Items.AddRange({WithoutArt(curPlayList.Item(0)), curPlayList.Item(1)})
+        curPlayList = list
+        iTrackNum = {0, 1}
+        iWhichTrackNum = 0
+        sDuplicates.Clear()
+        art.GetRandomAlbumArt()
+        Assert.Same(curPlayList.Item(1), art.Media)
+        Assert.NotEqual("", art.AlbumArtURL)
+
+        ' Without art the tiles open on the answer's letters.
+        Dim bare As New frmBonusCoverGame
+        bare.Show()
+        bare.mceStop.InvokeMCEClick()
+        Assert.Equal(15, bare.SquaresLeftCounter)
+
+        ' The last round opens every tile and stops.
+        Using Watchdog(60)
+            Dim last As New frmBonusCoverGame With {.AlbumArt = art.AlbumArtURL, .MediaUsed = art.Media, .FinishGame = True}
+            last.Show()
+            last.timerTotalCountDown.Stop()
+            last.timerMemoryHide.Interval = 10
+            Pump(800)
+            Assert.Equal(0, last.SquaresLeftCounter)
+        End Using
+    End Sub
+
+    Private Function WithoutArt(ByVal track As IWMPMedia) As IWMPMedia
+        Dim copy As New IWMPMedia
+        For Each pair As KeyValuePair(Of String, String) In track.Info
+            copy.Info(pair.Key) = pair.Value
+        Next
+        copy.Info("WM/WMCollectionID") = "no art"
+        Return copy
+    End Function
+
+    <Fact>
+    Public Sub WithoutAlbumArtTheCoverTurnPlaysTheWordGame()
+        SetPlayers("Ann")
+        iCurrentPlayer = 1
+        CreatePlayList()
+        Dim list As New IWMPPlaylist
+        For i As Integer = 0 To curPlayList.count - 1
+            list.Items.Add(WithoutArt(curPlayList.Item(i)))
+        Next
+        curPlayList = list
+        GetType(GamePlay).GetField("bGameCover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, True)
+        GetType(GamePlay).GetField("bWordGame", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, False)
+        Dim shown As Boolean = False
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim puzzle As frmWordPuzzle = Application.OpenForms.OfType(Of frmWordPuzzle)().FirstOrDefault()
+                                   If puzzle Is Nothing OrElse Not puzzle.mceStop.Visible Then Exit Sub
+                                   timer.Stop()
+                                   shown = True
+                                   puzzle.HideBonusGame()
+                               End Sub
+        timer.Start()
+        Using Watchdog(60)
+            BonusGame()
+        End Using
+        timer.Stop()
+        Assert.True(shown)
+    End Sub
+
+    <Fact>
+    Public Sub TheWordPuzzleFinaleSolvesTileByTileAndStops()
+        SetPlayers("Ann")
+        iCurrentPlayer = 1
+        CreatePlayList()
+        Dim puzzle As New frmWordPuzzle With {.FinishGame = True}
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub() If puzzle.Visible Then puzzle.timerMemoryHide.Interval = 10
+        timer.Start()
+        Using Watchdog(120)
+            puzzle.ShowDialog()
+            timer.Stop()
+            Pump(300)
+        End Using
+        Assert.True(puzzle.GameResetted)
+        Assert.False(puzzle.timerMemoryHide.Enabled)
+        puzzle.Dispose()
     End Sub
 
     <Fact>
@@ -174,6 +258,33 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub WithoutAPlayableTrackTheSearchEndsAndTheReadyScreenKeepsTrying()
+        CreatePlayList()
+        Dim missing As New IWMPMedia
+        missing.Info("SourceURL") = "/nonexistent/gone.wav"
+        Dim empty As New IWMPMedia
+        empty.Info("SourceURL") = IO.Path.GetTempFileName()
+        empty.Info("Name") = "Silence"
+        Dim list As New IWMPPlaylist
+        list.Items.AddRange({missing, missing})
+        curPlayList = list
+        iTrackNum = {0, 1}
+        Using Watchdog(60)
+            Assert.Throws(Of IO.FileNotFoundException)(Sub() GetTrack())
+            list.Items(1) = empty
+            Assert.StartsWith("Could not play", Assert.Throws(Of Exception)(Sub() NewSong(False)).Message)
+            list.Items(1) = missing
+            Dim ready As New frmPlayersReady
+            ready.Show()
+            Pump(300)
+            Assert.True(ready.Visible)
+            CreatePlayList()
+            Pump(5500)
+            Assert.False(ready.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SuggestMusicSelectsByGenreAndRating()
         Assert.Equal(12, SuggestMusic("All Music", "1 Star").count)
         Dim rock As IWMPPlaylist = SuggestMusic("Rock", "1 Star")
@@ -187,14 +298,17 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub ReopenedPlayersScreenRemovesThePlayerOfTheRow()
-        SetPlayers("Ann", "Bob", "Cy")
+    Public Sub ReopenedPlayersScreenRemovesThePlayerOfTheRowAndTakesNoFifth()
+        SetPlayers("Ann", "Bob", "Cy", "Dan")
         Dim players As New frmAddChangePlayers
         players.Show()
+        Assert.False(players.mceTextPlayer.Visible)
+        Assert.False(players.mceAddPlayer.Visible)
         CType(players.GetControlByName("mcePlayerRemove0"), _10feetcontrols.MCEButton).InvokeMCEClick()
-        Assert.Equal({"Bob", "Cy"}, sPlayers.Cast(Of String).ToArray())
+        Assert.Equal({"Bob", "Cy", "Dan"}, sPlayers.Cast(Of String).ToArray())
+        Assert.True(players.mceAddPlayer.Visible)
         CType(players.GetControlByName("mcePlayerRemove1"), _10feetcontrols.MCEButton).InvokeMCEClick()
-        Assert.Equal({"Bob"}, sPlayers.Cast(Of String).ToArray())
+        Assert.Equal({"Bob", "Dan"}, sPlayers.Cast(Of String).ToArray())
     End Sub
 
     <Fact>

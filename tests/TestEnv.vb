@@ -20,13 +20,13 @@ Module TestEnv
             Next
             Environment.SetEnvironmentVariable("WMP_LIBRARY", Path.Combine(library, "library.tsv"))
             Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
-            Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "AV Soft"))
             ready = True
         End If
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             If form IsNot fBackground Then form.Dispose()
         Next
         sPlayers.Clear()
+        sDuplicates.Clear()
         iPlayerCount = 0
         iCurrentPlayer = 0
         settingRating = "4 Stars"
@@ -44,6 +44,13 @@ Module TestEnv
         iPlayerCount = names.Length
         ReDim iPlayersScore(iPlayerCount)
     End Sub
+
+    ''' <summary>
+    ''' Ends the run as failed when the code under test has not come back within the time.
+    ''' </summary>
+    Public Function Watchdog(ByVal seconds As Integer) As IDisposable
+        Return New Threading.Timer(Sub(state) Environment.FailFast("Hung for " & seconds & " seconds"), Nothing, seconds * 1000, Threading.Timeout.Infinite)
+    End Function
 
     ''' <summary>
     ''' Lets the forms' timers and painting run for a while.
