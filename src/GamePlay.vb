@@ -39,7 +39,6 @@ Module GamePlay
     ''' </summary>
     Sub PlayGame()
         Dim i As Integer
-        Dim j As Integer
         Dim frm As frmGameOver
 
 
@@ -241,10 +240,10 @@ Module GamePlay
         Dim pListAV As IWMPPlaylist
 
         With Player
-            If .playlistCollection.getByName(My.Settings.AVPlayListName.ToString).count > 0 Then
-                pListAV = .playlistCollection.getByName(My.Settings.AVPlayListName.ToString).Item(0)
+            If .playlistCollection.getByName(My.Settings.AVPlayListName).count > 0 Then
+                pListAV = .playlistCollection.getByName(My.Settings.AVPlayListName).Item(0)
             Else
-                pListAV = .playlistCollection.newPlaylist(My.Settings.AVPlayListName.ToString)
+                pListAV = .playlistCollection.newPlaylist(My.Settings.AVPlayListName)
             End If
             pListAV.appendItem(Player.currentMedia)
         End With
@@ -456,7 +455,6 @@ Module GamePlay
 
         Select Case iSpeedFactor
             Case 0
-                iAnswerPoints = iAnswerPoints
                 sAnswerResult = "Correct!"
             Case -2 To -1, 1 To 2
                 iAnswerPoints = iAnswerPoints - (5)
@@ -523,7 +521,6 @@ Module GamePlay
     Sub GameIntroGuess()
         Dim frmSong As frmGameIntroSample
         Dim iStart, iStop As Double
-        Dim dTemp As Double
 
         frmSong = New frmGameIntroSample
         sQuestion = "What is the Title and Artist?"
@@ -539,8 +536,6 @@ Module GamePlay
         frmSong.CountDown.Value = 0
 
         frmSong.Show()
-        dTemp = [Player].currentMedia.duration
-        If dTemp > 60 Then dTemp = dTemp - 60
         iStart = 0
         iStop = iStart + My.Settings.IntroGameDuration
         [Player].controls.currentPosition = iStart

@@ -94,7 +94,7 @@ Public Class frmAddChangePlayers
                 .Visible = True
             End With
 
-            Me.Controls.Add(CType(mcePlayerLabel, System.Windows.Forms.Control))
+            Me.Controls.Add(mcePlayerLabel)
 
             'Now add the remove button beside each player
             Dim mceChangePlayer As New _10feetcontrols.MCEButton
@@ -107,7 +107,7 @@ Public Class frmAddChangePlayers
                 .Visible = True
             End With
             AddHandler mceChangePlayer.MCEClick, AddressOf mceChangePlayer_MCEClick
-            Me.Controls.Add(CType(mceChangePlayer, System.Windows.Forms.Control))
+            Me.Controls.Add(mceChangePlayer)
         Next
 
         'clear the textbox and put the cursor in the textbox
@@ -139,7 +139,7 @@ Public Class frmAddChangePlayers
             .Visible = True
         End With
 
-        Me.Controls.Add(CType(mcePlayerLabel, System.Windows.Forms.Control))
+        Me.Controls.Add(mcePlayerLabel)
 
         'Now add the remove button beside the player
         Dim mceChangePlayer As New _10feetcontrols.MCEButton
@@ -151,7 +151,7 @@ Public Class frmAddChangePlayers
             .Visible = True
         End With
         AddHandler mceChangePlayer.MCEClick, AddressOf mceChangePlayer_MCEClick
-        Me.Controls.Add(CType(mceChangePlayer, System.Windows.Forms.Control))
+        Me.Controls.Add(mceChangePlayer)
 
         'add the player into the collection and control
         iPlayerCount += 1

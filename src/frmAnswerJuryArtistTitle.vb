@@ -12,7 +12,6 @@ Public Class frmAnswerJuryArtistTitle
     ''' </summary>
     Private Sub mceCorrect_MCEClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mceCorrect.MCEClick
 
-        iAnswerPoints = iAnswerPoints
         sAnswerResult = "Correct!"
 
         ' Increment points score of active player for answer given

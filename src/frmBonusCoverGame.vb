@@ -1,6 +1,5 @@
 Imports WMPLib
 Public Class frmBonusCoverGame
-    Inherits _callevo.frmTemplate
 
     Private AlbumArtURL As String = ""
     Public Property AlbumArt() As String
@@ -147,7 +146,6 @@ Public Class frmBonusCoverGame
         mceGuess.Visible = True
         mceDontGuess.Visible = False
         mceStop.Visible = False
-        mceGuess.Focus()
         mceGuess.Focus()
         _objMCEFocusControl = mceGuess
         lblExplain.Text = "All players can still try to guess, but don't forget, if you're wrong, you will lose points."
@@ -317,7 +315,7 @@ Public Class frmBonusCoverGame
             picCover.BringToFront()
         Else
             For i As Integer = 1 To 16
-                curHighlightedLabel = CType(GetControlByName("lblCover" & i.ToString), Label)
+                curHighlightedLabel = GetControlByName("lblCover" & i.ToString)
                 curHighlightedLabel.Text = Mid(sCoverAnswer, i, 1)
             Next
         End If
@@ -330,7 +328,7 @@ Public Class frmBonusCoverGame
                 timerTotalCountDown.Stop()
                 timerMemoryHide.Stop()
                 mceGuess.Visible = False
-                lblExplain.Text = "Nobody dared to answer!" & vbCrLf & sCoverAnswer.ToString
+                lblExplain.Text = "Nobody dared to answer!" & vbCrLf & sCoverAnswer
                 lblPlayer.MCELabelButtonCaption = "Losers"
                 ShowFullPic()
                 SoundManager.SoundFileName = Application.StartupPath & "\Sounds\ohno.wav"

@@ -126,11 +126,6 @@ Public Class frmDialogTemplate
     Public Sub SetControlFocus(ByVal strControlName As String)
         Dim objControl As Control
         objControl = GetControlByName(strControlName)
-        Dim strCurName, strCurType As String
-        Dim intCurNumber As Integer
-        strCurName = strControlName
-        strCurType = Regex.Match(strCurName, "\D+").ToString
-        intCurNumber = Convert.ToInt32("0" & Regex.Match(strCurName, "\d+").ToString)
         If Not objControl Is Nothing Then
             objControl.Focus()
             _objMCEFocusControl = objControl

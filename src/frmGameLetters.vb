@@ -68,7 +68,7 @@ Public Class frmGameLetters
         Try
             Player2.settings.volume = 25
 
-            If CInt(CSng(Rnd() * 2)) = 1 Then
+            If CInt(Rnd() * 2) = 1 Then
                 Player2.URL = Application.StartupPath & "\sounds\missionimpossiblesample.wma"
             Else
                 Player2.URL = Application.StartupPath & "\sounds\popcornsample.wma"

@@ -11,8 +11,6 @@ Public Class frmGameOver
 
         mceContinue.Focus()
         _objMCEFocusControl = mceContinue
-        mceContinue.Focus()
-        _objMCEFocusControl = mceContinue
         Application.DoEvents()
 
         Player.settings.setMode("loop", True)

@@ -77,13 +77,10 @@ Public Class frmMain
 
         Do Until reader.Read = False
             Dim sHighScoreItem As ListViewItem
-            Dim sName As String
 
             x = x + 1
 
             sHighScoreItem = New ListViewItem
-
-            sName = reader.Item("Name").ToString
 
             ' The rank is the row's position in the descending score order, counting from 1. Equal
             ' scores still get different ranks.

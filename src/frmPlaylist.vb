@@ -17,7 +17,7 @@ Public Class frmPlaylist
 
         Dim intI As Integer
         Dim StrData As String
-        Dim ClsPl As IWMPPlaylist = (CType(Player, WMPLib.IWMPPlayer4)).mediaCollection.getByAttribute("MediaType", "playlist")
+        Dim ClsPl As IWMPPlaylist = Player.mediaCollection.getByAttribute("MediaType", "playlist")
         ClsPl.setItemInfo("SortAttribute", "Name")
 
         ' "All Music" must stay at index 0. The star controls are shown only for index 0, and the
@@ -30,7 +30,6 @@ Public Class frmPlaylist
             ' A playlist that fails to read is skipped, not fatal.
             Try
                 StrData = ClsPl.Item(intI).name
-                Dim oNode As New TreeNode
                 ' Playlists whose name contains GameVars.strWMPPlaylist are left out. InStr
                 ' returns 0 only when that text is absent.
                 If InStr(StrData, GameVars.strWMPPlaylist) = 0 Then

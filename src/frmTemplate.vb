@@ -191,8 +191,6 @@ Public Class frmTemplate
     ''' </summary>
     Private Sub SetControlFocus(ByVal strControlName As String)
         Dim ctrFocus As System.Windows.Forms.Control = GetControlByName(strControlName)
-        Dim strPrefix As String = System.Text.RegularExpressions.Regex.Match(strControlName, "\D+").ToString
-        Dim intOrder As Int32 = Convert.ToInt32("0" & System.Text.RegularExpressions.Regex.Match(strControlName, "\d+").ToString)
 
 
         If Not ctrFocus Is Nothing Then
@@ -389,8 +387,7 @@ Public Class frmTemplate
             If iNumber <> _bKeyTimeOutPrevious Then
                 _bKeyTimeOut = 0
                 _bKeyTimeOutPrevious = iNumber
-                Dim MyContent As System.Windows.Forms.TextBox = _objMCEFocusControl
-                MyContent.SelectionStart = MyContent.TextLength
+                txtTextbox.SelectionStart = txtTextbox.TextLength
             End If
 
             With txtTextbox

@@ -111,7 +111,6 @@ Public Class frmWordPuzzle
         mceStop.Visible = False
 
         mcebtnGuess.Focus()
-        mcebtnGuess.Focus()
         _objMCEFocusControl = mcebtnGuess
         lblExplain.Text = "All players can still try to guess, but don't forget, if you're wrong, you will lose points."
 
@@ -128,7 +127,7 @@ Public Class frmWordPuzzle
         If Not curHighlightedLabel Is Nothing Then
             If Not bSquares(curHighlightedLabel.Name.Replace("Letter", "")) Then    'If this letter no longer exists
                 curHighlightedLabel.BackColor = Color.Green
-            ElseIf CInt(curHighlightedLabel.Name.ToString.Replace("Letter", "")) = Me.MagicSquare Then    'If this is the bonus square
+            ElseIf CInt(curHighlightedLabel.Name.Replace("Letter", "")) = Me.MagicSquare Then    'If this is the bonus square
                 curHighlightedLabel.BackColor = Color.Yellow
             Else    'Not done yet. back to red
                 curHighlightedLabel.BackColor = Color.Red
@@ -201,7 +200,7 @@ Public Class frmWordPuzzle
                 timerMemoryHide.Stop()
                 mcebtnGuess.Visible = False
 
-                lblExplain.Text = "Nobody dared to answer!" & vbNewLine & sBonusAnswer.ToString
+                lblExplain.Text = "Nobody dared to answer!" & vbNewLine & sBonusAnswer
                 lblPlayer.MCELabelButtonCaption = "Losers"
                 ShowFullPic()
                 SoundFileName = Application.StartupPath & "\Sounds\ohno.wav"
@@ -563,7 +562,7 @@ DoubleCall:
             If bSquares(i) Then
                 ' Fills each unsolved tile with the letter at the same position of the answer.
                 ' Tiles map one-to-one to its characters.
-                curHighlightedLabel = CType(GetControlByName("Letter" + i.ToString()), Label)
+                curHighlightedLabel = GetControlByName("Letter" + i.ToString())
                 Try
                     curHighlightedLabel.Text = sBonusAnswer.Chars(i).ToString.ToUpper
                     curHighlightedLabel.BackColor = Color.Green

@@ -130,10 +130,6 @@ Namespace Global.WMPLib
         End Function
     End Class
 
-    Public Interface IWMPPlayer4
-        ReadOnly Property mediaCollection() As IWMPMediaCollection
-    End Interface
-
     Public Class IWMPSettings
         Private ReadOnly _player As WindowsMediaPlayer
         Private _rate As Double = 1
@@ -220,8 +216,6 @@ Namespace Global.WMPLib
     End Class
 
     Public Class WindowsMediaPlayer
-        Implements IWMPPlayer4
-
         Private _url As String = ""
         Public ReadOnly controls As IWMPControls
         Public ReadOnly settings As IWMPSettings
@@ -267,7 +261,7 @@ Namespace Global.WMPLib
             End Get
         End Property
 
-        Public ReadOnly Property mediaCollection() As IWMPMediaCollection Implements IWMPPlayer4.mediaCollection
+        Public ReadOnly Property mediaCollection() As IWMPMediaCollection
             Get
                 Return New IWMPMediaCollection
             End Get
