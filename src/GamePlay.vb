@@ -658,8 +658,8 @@ Public Class SoundManager
             soundObject.SoundLocation = strSoundFilePath
             soundObject.Play()
         Else
-            ' 5 is SND_ASYNC (1) plus SND_MEMORY (4), so bytSound is played as an in-memory wave.
-            sndPlaySound(bytSound, 5)
+            ' bytSound is played as an in-memory wave.
+            sndPlaySound(bytSound, SND_ASYNC Or SND_MEMORY)
         End If
     End Sub
     ''' <summary>

@@ -80,7 +80,7 @@ Public Class frmDialogTemplate
     End Sub
 
 
-    Private Sub frmTemplate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDialogTemplate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hands the remote this form's window handle; the handle exists by the time Load fires.
         MceRemote1.Initialize(Me.Handle)
     End Sub
@@ -251,7 +251,7 @@ Public Class frmDialogTemplate
 #End Region
 
 
-    Private Sub frmMain_MCERemoteButtonPressed(ByVal Button As _10feetcontrols.MCERemoteButtons) Handles Me.MCERemoteButtonPressed
+    Private Sub frmDialogTemplate_MCERemoteButtonPressed(ByVal Button As _10feetcontrols.MCERemoteButtons) Handles Me.MCERemoteButtonPressed
         Select Case Button
             ' Forward and Rewind are swallowed with no action.
             Case MCERemoteButtons.Forward

@@ -41,7 +41,7 @@ Public Class frmPause
 
     End Sub
 
-    Private Sub mceNewSong_MCEClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mcebtnNewSong.MCEClick
+    Private Sub mcebtnNewSong_MCEClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mcebtnNewSong.MCEClick
 
         NewSong(True)
 

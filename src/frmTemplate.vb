@@ -291,7 +291,7 @@ Public Class frmTemplate
 
     End Sub
 
-    Private Sub frmMain_MCERemoteButtonPressed(ByVal Button As _10feetcontrols.MCERemoteButtons) Handles Me.MCERemoteButtonPressed
+    Private Sub frmTemplate_MCERemoteButtonPressed(ByVal Button As _10feetcontrols.MCERemoteButtons) Handles Me.MCERemoteButtonPressed
         Select Case Button
             Case _10feetcontrols.MCERemoteButtons.MCERB_Stop
                 'Used only with the currently selected track

@@ -57,7 +57,7 @@ Public Class frmWordPuzzle
             ResetGame()
         End If
     End Sub
-    Private Sub frmGameLetters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmWordPuzzle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' ResetGame runs only while bFormLoaded is False. Every path that ends a round clears it
         ' again.
         If Not bFormLoaded Then
@@ -333,7 +333,7 @@ Public Class frmWordPuzzle
             rtb.UseMnemonic = False    ' Disable ampersand shortcut keys
             rtb.Name = "Letter" & rowpos.ToString()
             rtb.BackColor = Color.Red
-            rtb.Font = New Font("Tahoma", 72, 0, 3, 0)
+            rtb.Font = New Font("Tahoma", 72, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
             rtb.ForeColor = Color.White
 
             ' A space becomes a hidden 30-pixel gap, and a hyphen or apostrophe stays in place
