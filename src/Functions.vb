@@ -165,10 +165,10 @@ Module Functions
         Application.DoEvents()
     End Sub
     Function CreatePlayList() As Integer
-        If cmbPlayListName = "All Music" Then
+        If sPlayListName = "All Music" Then
             curPlayList = SuggestMusic("All Music", settingRating)
         Else
-            curPlayList = Player.playlistCollection.getByName(cmbPlayListName).Item(0)
+            curPlayList = Player.playlistCollection.getByName(sPlayListName).Item(0)
         End If
         Dim isongnum As Integer
         isongnum = curPlayList.count

@@ -1,5 +1,5 @@
 Module GameVars
-    Public cmbPlayListName As String = ""
+    Public sPlayListName As String = ""
     Public bJuryOverRide As Boolean = False
     Public fBackground As New frmBackground
     Public bNewPlaylistNeeded As Boolean = False

@@ -24,7 +24,7 @@ Partial Class frmMain
         Me.mcePlayers = New _10feetcontrols.MCELabelButton
         Me.mceExit = New _10feetcontrols.MCEButton
         Me.mcePlaylist = New _10feetcontrols.MCELabelButton
-        Me.mceGameMode = New _10feetcontrols.MCELabelButton
+        Me.mceNextTrack = New _10feetcontrols.MCELabelButton
         Me.mceStartGame = New _10feetcontrols.MCELabelButton
         Me.ScoresBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CalleVoDataSet = New _callevo.CalleVoDataSet
@@ -93,20 +93,20 @@ Partial Class frmMain
         Me.mcePlaylist.Size = New System.Drawing.Size(298, 54)
         Me.mcePlaylist.TabIndex = 2
         '
-        'mceGameMode
+        'mceNextTrack
         '
-        Me.mceGameMode.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.mceGameMode.BackColor = System.Drawing.Color.Transparent
-        Me.mceGameMode.Font = New System.Drawing.Font("Trebuchet MS", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mceGameMode.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.mceGameMode.Location = New System.Drawing.Point(62, 436)
-        Me.mceGameMode.Margin = New System.Windows.Forms.Padding(8, 9, 8, 9)
-        Me.mceGameMode.MCELabelButtonCaption = "Next Track"
-        Me.mceGameMode.MCELabelButtonEnabled = True
-        Me.mceGameMode.MCELabelButtonEnforced = False
-        Me.mceGameMode.Name = "mceGameMode"
-        Me.mceGameMode.Size = New System.Drawing.Size(298, 54)
-        Me.mceGameMode.TabIndex = 4
+        Me.mceNextTrack.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.mceNextTrack.BackColor = System.Drawing.Color.Transparent
+        Me.mceNextTrack.Font = New System.Drawing.Font("Trebuchet MS", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mceNextTrack.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.mceNextTrack.Location = New System.Drawing.Point(62, 436)
+        Me.mceNextTrack.Margin = New System.Windows.Forms.Padding(8, 9, 8, 9)
+        Me.mceNextTrack.MCELabelButtonCaption = "Next Track"
+        Me.mceNextTrack.MCELabelButtonEnabled = True
+        Me.mceNextTrack.MCELabelButtonEnforced = False
+        Me.mceNextTrack.Name = "mceNextTrack"
+        Me.mceNextTrack.Size = New System.Drawing.Size(298, 54)
+        Me.mceNextTrack.TabIndex = 4
         '
         'mceStartGame
         '
@@ -304,7 +304,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.panelHiScores)
         Me.Controls.Add(Me.mceStartGame)
-        Me.Controls.Add(Me.mceGameMode)
+        Me.Controls.Add(Me.mceNextTrack)
         Me.Controls.Add(Me.mcePlaylist)
         Me.Controls.Add(Me.mcePlayers)
         Me.Controls.Add(Me.mceExit)
@@ -322,7 +322,7 @@ Partial Class frmMain
     Friend WithEvents mceExit As _10feetcontrols.MCEButton
     Friend WithEvents mcePlayers As _10feetcontrols.MCELabelButton
     Friend WithEvents mcePlaylist As _10feetcontrols.MCELabelButton
-    Friend WithEvents mceGameMode As _10feetcontrols.MCELabelButton
+    Friend WithEvents mceNextTrack As _10feetcontrols.MCELabelButton
     Friend WithEvents mceStartGame As _10feetcontrols.MCELabelButton
     Friend WithEvents CalleVoDataSet As _callevo.CalleVoDataSet
     Friend WithEvents ScoresBindingSource As System.Windows.Forms.BindingSource

@@ -48,7 +48,7 @@ Public Class frmMain
         Functions.strConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & strAppData
         LoadHiScores()
 
-        GameVars.cmbPlayListName = "All Music"
+        GameVars.sPlayListName = "All Music"
         CreatePlayList()
 
         ' The sample loops until a game starts.
@@ -115,8 +115,8 @@ Public Class frmMain
             iPlayersScore(x) = 0
         Next
 
-        If cmbPlayListName.Length = 0 Then
-            cmbPlayListName = "All Music"
+        If sPlayListName.Length = 0 Then
+            sPlayListName = "All Music"
         End If
 
         ' With no players, the player dialog is shown before the round starts.
@@ -139,7 +139,7 @@ Public Class frmMain
         LoadHiScores()
     End Sub
 
-    Private Sub mceGameMode_MCEClick(ByVal sender As Object, ByVal e As EventArgs) Handles mceGameMode.MCEClick
+    Private Sub mceNextTrack_MCEClick(ByVal sender As Object, ByVal e As EventArgs) Handles mceNextTrack.MCEClick
         Player.URL = GetTrack.sourceURL
         Player.controls.play()
     End Sub

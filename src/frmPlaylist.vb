@@ -78,7 +78,7 @@ Public Class frmPlaylist
 
     Sub Getvaluesnow()
 
-        GameVars.cmbPlayListName = cmbPlaylists.SelectedItem.ToString
+        GameVars.sPlayListName = cmbPlaylists.SelectedItem.ToString
 
         ' Gives, for example, "1 Star" and "4 Stars".
         If iStars > 1 Then

@@ -81,14 +81,14 @@ Public Class JobTests
         choice.mceCheckItems.InvokeMCEClick()
         Assert.Equal("4 items in playlist", choice.mceCheckItems.MCELabelButtonCaption)
         choice.mceBack.InvokeMCEClick()
-        Assert.Equal("Rock and Jazz", cmbPlayListName)
+        Assert.Equal("Rock and Jazz", sPlayListName)
         Assert.Equal("5 Stars", settingRating)
     End Sub
 
     <Fact>
     Public Sub NextTrackPlaysATrackOfThePlaylist()
         Dim main As frmMain = StartMain()
-        main.mceGameMode.InvokeMCEClick()
+        main.mceNextTrack.InvokeMCEClick()
         Dim track As IWMPMedia = Player.currentMedia
         Assert.Contains(track, Enumerable.Range(0, curPlayList.count).Select(Function(i) curPlayList.Item(i)))
         Dim position As Double = Player.controls.currentPosition

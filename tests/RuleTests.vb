@@ -318,7 +318,7 @@ Public Class RuleTests
         For i As Integer = 1 To 8
             GetTrack()
         Next
-        cmbPlayListName = "Rock and Jazz"
+        sPlayListName = "Rock and Jazz"
         Assert.Equal(4, CreatePlayList())
         Dim track As IWMPMedia = GetTrack()
         Assert.Contains(track.getItemInfo("Genre"), {"Rock", "Jazz"})

@@ -31,7 +31,7 @@ Module TestEnv
         iCurrentPlayer = 0
         settingRating = "4 Stars"
         settingUnwantedGenres = ""
-        cmbPlayListName = "All Music"
+        sPlayListName = "All Music"
         bStopNow = False
         Player.controls.stop()
         Player.settings.rate = 1
