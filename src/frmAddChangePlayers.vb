@@ -16,7 +16,7 @@ Public Class frmAddChangePlayers
         End If
     End Sub
 
-    Private Sub mceChangePlayer_MCEClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mceRemovePlayer_MCEClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             'first get the player that was just removed
             'the control sent will always be a remove button 
@@ -73,7 +73,7 @@ Public Class frmAddChangePlayers
         'load the existing players and show them on the screen
         For i As Integer = 1 To sPlayers.Count
             'this is the placement for the add player control
-            Dim Top As Integer = mceTextPlayer.Top + mceTextPlayer.Height + 60
+            Dim iRowTop As Integer = mceTextPlayer.Top + mceTextPlayer.Height + 60
             ' Row pitch is the Add button height plus a 5 px gap; with the designer's 44 px that
             ' is 49.
             Dim controlheight As Integer = mceAddPlayer.Height + 5
@@ -83,10 +83,10 @@ Public Class frmAddChangePlayers
 
             With mcePlayerLabel
                 .Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
-                ' The i - 2 puts the first row one pitch above Top. With the designer sizes, Top
-                ' is 242 + 48 + 60 = 350, so row 1 is at 301 and row 2 at 350. AddPlayer uses the
-                ' same positions.
-                .Location = New System.Drawing.Point(Me.mceTextPlayer.Left, Top + (controlheight * (i - 2)))
+                ' The i - 2 puts the first row one pitch above iRowTop. With the designer sizes,
+                ' iRowTop is 242 + 48 + 60 = 350, so row 1 is at 301 and row 2 at 350. AddPlayer uses
+                ' the same positions.
+                .Location = New System.Drawing.Point(Me.mceTextPlayer.Left, iRowTop + (controlheight * (i - 2)))
                 .MCELabelButtonCaption = sPlayers(i).ToString
                 ' Suffixes run from 0, as in AddPlayer, so the remove button of index i ends in i - 1.
                 .Name = "mcePlayer" & (i - 1)
@@ -97,17 +97,17 @@ Public Class frmAddChangePlayers
             Me.Controls.Add(mcePlayerLabel)
 
             'Now add the remove button beside each player
-            Dim mceChangePlayer As New _10feetcontrols.MCEButton
-            With mceChangePlayer
-                .Location = New System.Drawing.Point(Me.mceAddPlayer.Left, Top + (controlheight * (i - 2)))
+            Dim mceRemovePlayer As New _10feetcontrols.MCEButton
+            With mceRemovePlayer
+                .Location = New System.Drawing.Point(Me.mceAddPlayer.Left, iRowTop + (controlheight * (i - 2)))
                 .MCEButtonClass = _10feetcontrols.MCEButton.MCEButtonType.ButtonRemove
                 .Name = "mcePlayerRemove" & (i - 1)
                 .Tag = "mcePlayerRemove" & (i - 1)
                 .Size = New System.Drawing.Size(51, 44)
                 .Visible = True
             End With
-            AddHandler mceChangePlayer.MCEClick, AddressOf mceChangePlayer_MCEClick
-            Me.Controls.Add(mceChangePlayer)
+            AddHandler mceRemovePlayer.MCEClick, AddressOf mceRemovePlayer_MCEClick
+            Me.Controls.Add(mceRemovePlayer)
         Next
 
         'clear the textbox and put the cursor in the textbox
@@ -121,7 +121,7 @@ Public Class frmAddChangePlayers
         'this is the placement for the add player control
         mceTextPlayer.Text = StrConv(mceTextPlayer.Text, VbStrConv.ProperCase)
 
-        Dim Top As Integer = mceTextPlayer.Top + mceTextPlayer.Height + 60
+        Dim iRowTop As Integer = mceTextPlayer.Top + mceTextPlayer.Height + 60
         Dim controlheight As Integer = mceAddPlayer.Height + 5
 
         'First add the player button
@@ -131,7 +131,7 @@ Public Class frmAddChangePlayers
             .Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right
             ' Uses the count before the increment, so the nth player added lands where
             ' AddExistingPlayers puts index n.
-            .Location = New System.Drawing.Point(Me.mceTextPlayer.Left, Top + (controlheight * (iPlayerCount - 1)))
+            .Location = New System.Drawing.Point(Me.mceTextPlayer.Left, iRowTop + (controlheight * (iPlayerCount - 1)))
             .MCELabelButtonCaption = Me.mceTextPlayer.Text
             ' The suffix is the count before the increment, so the first player added gets 0.
             .Name = "mcePlayer" & iPlayerCount
@@ -142,16 +142,16 @@ Public Class frmAddChangePlayers
         Me.Controls.Add(mcePlayerLabel)
 
         'Now add the remove button beside the player
-        Dim mceChangePlayer As New _10feetcontrols.MCEButton
-        With mceChangePlayer
-            .Location = New System.Drawing.Point(Me.mceAddPlayer.Left, Top + (controlheight * (iPlayerCount - 1)))
+        Dim mceRemovePlayer As New _10feetcontrols.MCEButton
+        With mceRemovePlayer
+            .Location = New System.Drawing.Point(Me.mceAddPlayer.Left, iRowTop + (controlheight * (iPlayerCount - 1)))
             .MCEButtonClass = _10feetcontrols.MCEButton.MCEButtonType.ButtonRemove
             .Name = "mcePlayerRemove" & iPlayerCount
             .Size = New System.Drawing.Size(51, 44)
             .Visible = True
         End With
-        AddHandler mceChangePlayer.MCEClick, AddressOf mceChangePlayer_MCEClick
-        Me.Controls.Add(mceChangePlayer)
+        AddHandler mceRemovePlayer.MCEClick, AddressOf mceRemovePlayer_MCEClick
+        Me.Controls.Add(mceRemovePlayer)
 
         'add the player into the collection and control
         iPlayerCount += 1

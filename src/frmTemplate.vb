@@ -21,11 +21,11 @@ Public Class frmTemplate
     Private _intButtonScrollOffset As Integer = 0
     Private _blnFirstPaint As Boolean = True
     ''' <summary>
-    ''' The position in the current key's letter cycle. _bKeyTimeOutPrevious holds the digit of the
+    ''' The position in the current key's letter cycle. _intKeyPrevious holds the digit of the
     ''' last press.
     ''' </summary>
-    Private _bKeyTimeOut As Int16 = 0
-    Private _bKeyTimeOutPrevious As Int16
+    Private _intKeyCycle As Int16 = 0
+    Private _intKeyPrevious As Int16
     Dim tKeyTimeOut As New Timers.Timer(500)
 
     ''' <summary>
@@ -123,7 +123,7 @@ Public Class frmTemplate
             If _objMCEFocusControl.GetType().ToString = "System.Windows.Forms.TextBox" Then
                 ' Resetting the cycle and moving the caret to the end commits the last letter, so
                 ' a later press of the same key appends a new character instead of replacing it.
-                _bKeyTimeOut = 0
+                _intKeyCycle = 0
                 SetText()
             End If
         End If
@@ -384,9 +384,9 @@ Public Class frmTemplate
 
             ' A different digit starts a new cycle from its first letter and moves the caret to
             ' the end, which commits the selected character and appends after it.
-            If iNumber <> _bKeyTimeOutPrevious Then
-                _bKeyTimeOut = 0
-                _bKeyTimeOutPrevious = iNumber
+            If iNumber <> _intKeyPrevious Then
+                _intKeyCycle = 0
+                _intKeyPrevious = iNumber
                 txtTextbox.SelectionStart = txtTextbox.TextLength
             End If
 
@@ -396,65 +396,65 @@ Public Class frmTemplate
                 Select Case iNumber
                     Case 2
                         'ABC2 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "A" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "B" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "C" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "2" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "A" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "B" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "C" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "2" : _intKeyCycle = 0 : Exit Select
                     Case 3
                         'DEF3 key 
-                        If _bKeyTimeOut = 0 Then .SelectedText = "D" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "E" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "F" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "3" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "D" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "E" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "F" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "3" : _intKeyCycle = 0 : Exit Select
                     Case 4
                         'GHI4 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "G" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "H" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "I" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "4" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "G" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "H" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "I" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "4" : _intKeyCycle = 0 : Exit Select
                     Case 5
                         'JKL5 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "J" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "K" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "L" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "5" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "J" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "K" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "L" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "5" : _intKeyCycle = 0 : Exit Select
                     Case 6
                         'MNO6 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "M" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "N" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "O" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "6" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "M" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "N" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "O" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "6" : _intKeyCycle = 0 : Exit Select
                     Case 7
                         'PQRS7 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "P" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "Q" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "R" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "S" : _bKeyTimeOut = 4 : Exit Select
-                        If _bKeyTimeOut = 4 Then .SelectedText = "7" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "P" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "Q" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "R" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "S" : _intKeyCycle = 4 : Exit Select
+                        If _intKeyCycle = 4 Then .SelectedText = "7" : _intKeyCycle = 0 : Exit Select
                     Case 8
                         'TUV8 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "T" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "U" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "V" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "8" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "T" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "U" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "V" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "8" : _intKeyCycle = 0 : Exit Select
                     Case 9
                         'WXYZ9 key
-                        If _bKeyTimeOut = 0 Then .SelectedText = "W" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "X" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "Y" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "Z" : _bKeyTimeOut = 4 : Exit Select
-                        If _bKeyTimeOut = 4 Then .SelectedText = "9" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "W" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "X" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "Y" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "Z" : _intKeyCycle = 4 : Exit Select
+                        If _intKeyCycle = 4 Then .SelectedText = "9" : _intKeyCycle = 0 : Exit Select
                     Case 1
                         'Special characters
-                        If _bKeyTimeOut = 0 Then .SelectedText = "@" : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "'" : _bKeyTimeOut = 2 : Exit Select
-                        If _bKeyTimeOut = 2 Then .SelectedText = "1" : _bKeyTimeOut = 3 : Exit Select
-                        If _bKeyTimeOut = 3 Then .SelectedText = "!" : _bKeyTimeOut = 4 : Exit Select
-                        If _bKeyTimeOut = 4 Then .SelectedText = "?" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = "@" : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "'" : _intKeyCycle = 2 : Exit Select
+                        If _intKeyCycle = 2 Then .SelectedText = "1" : _intKeyCycle = 3 : Exit Select
+                        If _intKeyCycle = 3 Then .SelectedText = "!" : _intKeyCycle = 4 : Exit Select
+                        If _intKeyCycle = 4 Then .SelectedText = "?" : _intKeyCycle = 0 : Exit Select
                     Case 0
                         'Special characters
-                        If _bKeyTimeOut = 0 Then .SelectedText = " " : _bKeyTimeOut = 1 : Exit Select
-                        If _bKeyTimeOut = 1 Then .SelectedText = "0" : _bKeyTimeOut = 0 : Exit Select
+                        If _intKeyCycle = 0 Then .SelectedText = " " : _intKeyCycle = 1 : Exit Select
+                        If _intKeyCycle = 1 Then .SelectedText = "0" : _intKeyCycle = 0 : Exit Select
 
                 End Select
 
