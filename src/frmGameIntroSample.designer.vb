@@ -22,7 +22,7 @@ Partial Class frmGameIntroSample
         Me.components = New System.ComponentModel.Container
         Me.mcetxtAnswer = New System.Windows.Forms.TextBox
         Me.CountDown = New System.Windows.Forms.ProgressBar
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.countdownTimer = New System.Windows.Forms.Timer(Me.components)
         Me.lblExtraInfo = New _10feetcontrols.MCELabel
         Me.mcebtnAnswer = New _10feetcontrols.MCELabelButton
         Me.lblPlayer = New _10feetcontrols.MCELabel
@@ -53,9 +53,9 @@ Partial Class frmGameIntroSample
         Me.CountDown.Step = 1
         Me.CountDown.TabIndex = 4
         '
-        'Timer1
+        'countdownTimer
         '
-        Me.Timer1.Interval = 1000
+        Me.countdownTimer.Interval = 1000
         '
         'lblExtraInfo
         '
@@ -152,6 +152,6 @@ Partial Class frmGameIntroSample
     Friend WithEvents mcebtnAnswer As _10feetcontrols.MCELabelButton
     Friend WithEvents CountDown As System.Windows.Forms.ProgressBar
     Friend WithEvents lblExtraInfo As _10feetcontrols.MCELabel
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents countdownTimer As System.Windows.Forms.Timer
     Friend WithEvents lblInfo As System.Windows.Forms.Label
 End Class

@@ -30,10 +30,10 @@ Public Class frmGameIntroSample
 
     Public Sub AnswerNow()
         'first stop the timer
-        Timer1.Stop()
+        countdownTimer.Stop()
         ' Detaching the handler as well as stopping the timer means a later StartTimer cannot make
         ' a tick run AnswerNow again.
-        RemoveHandler Timer1.Tick, AddressOf Timer1_Tick
+        RemoveHandler countdownTimer.Tick, AddressOf countdownTimer_Tick
 
         bStopNow = True
 
@@ -71,15 +71,15 @@ Public Class frmGameIntroSample
         ' With Maximum 15 and a 1000 ms interval the contestant gets about 15 seconds. The count
         ' reaches 5 after 10 ticks.
         CountDown.Value = CountDown.Maximum
-        Timer1.Start()
+        countdownTimer.Start()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub countdownTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles countdownTimer.Tick
         ' Value must not drop below Minimum. The tick that reaches Minimum stops the timer, so no
         ' later tick lowers it.
         CountDown.Value -= 1
         If CountDown.Value = CountDown.Minimum Then
-            Timer1.Stop()
+            countdownTimer.Stop()
             AnswerNow()
         End If
         ' At Minimum, AnswerNow has already run and no case matches, so the spoken count ends at

@@ -39,34 +39,34 @@ Public Class frmGameOver
         Next
     End Sub
     Private Sub LoadHighScores()
-        'Access the GameTable...
-        Dim cmdConnecting1 As New OleDb.OleDbCommand
-        Dim dtrReader1 As OleDbDataReader
+        'Access the Scores table...
+        Dim cmdScores As New OleDb.OleDbCommand
+        Dim dtrScores As OleDbDataReader
         Dim iCount As Integer = 0
 
         lvHiScores.Items.Clear()
 
-        'Connect to The GameTable
-        cmdConnecting1.Connection = New OleDb.OleDbConnection(strConn)
-        cmdConnecting1.Connection.Open()
+        'Connect to the Scores table
+        cmdScores.Connection = New OleDb.OleDbConnection(strConn)
+        cmdScores.Connection.Open()
 
-        'Displaying the GameTable...
-        cmdConnecting1.CommandText = "SELECT Scores.Name, Scores.Score FROM(Scores) ORDER BY Scores.Score DESC;"
-        dtrReader1 = cmdConnecting1.ExecuteReader
+        'Displaying the Scores table...
+        cmdScores.CommandText = "SELECT Scores.Name, Scores.Score FROM(Scores) ORDER BY Scores.Score DESC;"
+        dtrScores = cmdScores.ExecuteReader
 
-        'Read the GameTable...
-        Do While dtrReader1.Read
+        'Read the Scores table...
+        Do While dtrScores.Read
             iCount += 1
             Dim lvi As New ListViewItem
-            Dim sName As String = dtrReader1("Name").ToString
+            Dim sName As String = dtrScores("Name").ToString
 
             lvi.Text = iCount.ToString & ". "
-            lvi.SubItems.Add(dtrReader1("Name").ToString)
-            lvi.SubItems.Add(dtrReader1("Score").ToString)
+            lvi.SubItems.Add(dtrScores("Name").ToString)
+            lvi.SubItems.Add(dtrScores("Score").ToString)
 
             ' Every row with this name and score turns red, so earlier games with the same result
             ' are highlighted too.
-            If sName = sHigh And dtrReader1("Score").ToString = iHigh.ToString Then
+            If sName = sHigh And dtrScores("Score").ToString = iHigh.ToString Then
                 lvi.ForeColor = Color.Red
 
             Else
@@ -76,8 +76,8 @@ Public Class frmGameOver
             lvHiScores.Items.Add(lvi)
         Loop
 
-        'Disconnect from the GameTable...
-        cmdConnecting1.Connection.Close()
+        'Disconnect from the Scores table...
+        cmdScores.Connection.Close()
     End Sub
 
     Private Sub timerShowPanels_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerShowPanels.Tick

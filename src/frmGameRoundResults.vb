@@ -3,8 +3,8 @@ Public Class frmGameRoundResults
         ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles mcebtnPause.MCEClick
 
-        Dim frmPause1 As New frmPause
-        frmPause1.ShowDialog()
+        Dim fPause As New frmPause
+        fPause.ShowDialog()
         ' Set only after the pause dialog closes, because ShowDialog blocks until then.
         bStopNow = True
 

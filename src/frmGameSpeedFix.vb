@@ -59,17 +59,17 @@ Public Class frmGameSpeedFix
 #End Region
 
     Sub SpeedUp()
-        Dim iNewSpeed As Double
+        Dim dNewSpeed As Double
 
-        iNewSpeed = Player.settings.rate + 0.03
+        dNewSpeed = Player.settings.rate + 0.03
 
         ' Any result in [0.97, 1.03) becomes exactly 1, so stepping back toward normal lands on
         ' exact normal speed; for example 0.94 + 0.03 gives 1.
-        If iNewSpeed >= 0.97 And iNewSpeed < 1.03 Then
-            iNewSpeed = 1
+        If dNewSpeed >= 0.97 And dNewSpeed < 1.03 Then
+            dNewSpeed = 1
         End If
 
-        Player.settings.rate = iNewSpeed
+        Player.settings.rate = dNewSpeed
 
         With Player.controls
             ' Each speed change also steps playback back half a second.
@@ -83,16 +83,16 @@ Public Class frmGameSpeedFix
     End Sub
 
     Sub SpeedDown()
-        Dim iNewSpeed As Double
+        Dim dNewSpeed As Double
 
-        iNewSpeed = Player.settings.rate - 0.03
+        dNewSpeed = Player.settings.rate - 0.03
 
         ' As in SpeedUp one step away from normal leaves it: 1 less 0.03 stays 0.97.
-        If iNewSpeed > 0.97 And iNewSpeed < 1.03 Then
-            iNewSpeed = 1
+        If dNewSpeed > 0.97 And dNewSpeed < 1.03 Then
+            dNewSpeed = 1
         End If
 
-        Player.settings.rate = iNewSpeed
+        Player.settings.rate = dNewSpeed
 
         With Player.controls
             .currentPosition = .currentPosition - 0.5

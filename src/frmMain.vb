@@ -61,9 +61,7 @@ Public Class frmMain
     Public Sub LoadHiScores()
         Dim cmdScores As New OleDb.OleDbCommand
         Dim reader As OleDbDataReader
-        Dim x As New Integer
-
-        x = 0
+        Dim iRank As Integer = 0
 
         lvHiScores.Items.Clear()
 
@@ -76,20 +74,20 @@ Public Class frmMain
         reader = cmdScores.ExecuteReader
 
         Do Until reader.Read = False
-            Dim sHighScoreItem As ListViewItem
+            Dim lviHighScore As ListViewItem
 
-            x = x + 1
+            iRank = iRank + 1
 
-            sHighScoreItem = New ListViewItem
+            lviHighScore = New ListViewItem
 
             ' The rank is the row's position in the descending score order, counting from 1. Equal
             ' scores still get different ranks.
-            sHighScoreItem.Text = x.ToString & ". "
-            sHighScoreItem.SubItems.Add(reader.Item("Name").ToString)
-            sHighScoreItem.SubItems.Add(reader.Item("Score").ToString)
-            sHighScoreItem.ForeColor = Color.White
+            lviHighScore.Text = iRank.ToString & ". "
+            lviHighScore.SubItems.Add(reader.Item("Name").ToString)
+            lviHighScore.SubItems.Add(reader.Item("Score").ToString)
+            lviHighScore.ForeColor = Color.White
 
-            Me.lvHiScores.Items.Add(sHighScoreItem)
+            Me.lvHiScores.Items.Add(lviHighScore)
         Loop
 
         ' Width -1 sizes each column to its longest entry. The name column then takes whatever is

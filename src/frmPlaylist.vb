@@ -16,9 +16,9 @@ Public Class frmPlaylist
     Sub GetPlayLists()
 
         Dim intI As Integer
-        Dim StrData As String
-        Dim ClsPl As IWMPPlaylist = Player.mediaCollection.getByAttribute("MediaType", "playlist")
-        ClsPl.setItemInfo("SortAttribute", "Name")
+        Dim sPlaylistName As String
+        Dim plPlaylists As IWMPPlaylist = Player.mediaCollection.getByAttribute("MediaType", "playlist")
+        plPlaylists.setItemInfo("SortAttribute", "Name")
 
         ' "All Music" must stay at index 0. The star controls are shown only for index 0, and the
         ' Down button stops there. Setting SelectedIndex raises SelectedIndexChanged, which draws
@@ -26,14 +26,14 @@ Public Class frmPlaylist
         cmbPlaylists.Items.Add("All Music")
         cmbPlaylists.SelectedIndex = 0
 
-        For intI = 0 To ClsPl.count - 1
+        For intI = 0 To plPlaylists.count - 1
             ' A playlist that fails to read is skipped, not fatal.
             Try
-                StrData = ClsPl.Item(intI).name
+                sPlaylistName = plPlaylists.Item(intI).name
                 ' Playlists whose name contains GameVars.strWMPPlaylist are left out. InStr
                 ' returns 0 only when that text is absent.
-                If InStr(StrData, GameVars.strWMPPlaylist) = 0 Then
-                    cmbPlaylists.Items.Add(StrData)
+                If InStr(sPlaylistName, GameVars.strWMPPlaylist) = 0 Then
+                    cmbPlaylists.Items.Add(sPlaylistName)
                 End If
             Catch ex As Exception
             End Try
