@@ -260,25 +260,25 @@ Module GamePlay
         fPlayersReady.ShowDialog()
         fPlayersReady.Dispose()
     End Sub
-    Sub PlaySample(Optional ByVal iDuration As Double = 10, Optional ByVal iReset As Boolean = False)
+    Sub PlaySample(Optional ByVal iDuration As Double = 10, Optional ByVal bResume As Boolean = False)
         bStopNow = False
         Dim iStart As Double
         Dim iStop As Double
-        Dim dTemp As Double
+        Dim dLength As Double
 
-        dTemp = [Player].currentMedia.duration
+        dLength = [Player].currentMedia.duration
         ' Halve the duration less a minute. A 240 s track gives 180, so the clip runs from 90 to
         ' 100 s. Tracks of 60 s or less use their whole length.
-        If dTemp > 60 Then dTemp = dTemp - 60
+        If dLength > 60 Then dLength = dLength - 60
 
-        If Not (iReset) Then
-            iStart = CInt(dTemp / 2)
+        If Not (bResume) Then
+            iStart = CInt(dLength / 2)
             iStop = iStart + iDuration
             [Player].controls.currentPosition = iStart
             [Player].controls.play()
         Else
-            ' Reset keeps the current position and waits another iDuration seconds without calling
-            ' play.
+            ' Resuming keeps the current position and waits another iDuration seconds without
+            ' calling play.
             iStop = [Player].controls.currentPosition + iDuration
         End If
 
@@ -290,13 +290,13 @@ Module GamePlay
     End Sub
 
     ''' <summary>
-    ''' This starts playback and returns at once, so the caller must stop the player. Reset resumes
-    ''' from the current position instead of the middle.
+    ''' This starts playback and returns at once, so the caller must stop the player. bResume plays
+    ''' on from the current position instead of the middle.
     ''' </summary>
-    Sub PlaySampleUntimed(Optional ByVal iReset As Boolean = False)
+    Sub PlaySampleUntimed(Optional ByVal bResume As Boolean = False)
         Dim iStart As Double
         bStopNow = False
-        If Not (iReset) Then
+        If Not (bResume) Then
             iStart = CInt([Player].currentMedia.duration / 2)
             [Player].controls.currentPosition = iStart
         End If
@@ -428,10 +428,10 @@ Module GamePlay
         fSpeed.CountDown.Value = 0
         fSpeed.lblExtraInfo.MCELabelButtonCaption = sCurrentSongTitle
         fSpeed.Show()
-        Dim dTemp As Double
-        dTemp = [Player].currentMedia.duration
-        If dTemp > 60 Then dTemp = dTemp - 60
-        iStart = CInt(Rnd() * dTemp)
+        Dim dLength As Double
+        dLength = [Player].currentMedia.duration
+        If dLength > 60 Then dLength = dLength - 60
+        iStart = CInt(Rnd() * dLength)
         iStop = iStart + settingMidPlayTime
         [Player].controls.currentPosition = iStart
         ' These override the settingMidPlayTime maximum set above, so the bar starts full at 30.
@@ -562,7 +562,7 @@ Module GamePlay
     Sub GameMidPlayGuess()
         Dim frmSong As frmGameIntroSample
         Dim iStart, iStop As Double
-        Dim dTemp As Double
+        Dim dLength As Double
 
         frmSong = New frmGameIntroSample
         sQuestion = "What is the Title and Artist?"
@@ -578,12 +578,12 @@ Module GamePlay
         frmSong.CountDown.Value = 0
         frmSong.Show()
 
-        dTemp = [Player].currentMedia.duration
-        If dTemp > 60 Then dTemp = dTemp - 60
+        dLength = [Player].currentMedia.duration
+        If dLength > 60 Then dLength = dLength - 60
 
         ' For tracks over a minute, the start is random within the duration less 60 seconds. A 240
         ' s track starts between 0 and 180 s.
-        iStart = CInt(Rnd() * dTemp)
+        iStart = CInt(Rnd() * dLength)
         iStop = iStart + settingMidPlayTime
         [Player].controls.currentPosition = iStart
 

@@ -234,7 +234,7 @@ Public Class frmBonusCoverGame
         TotalCountDown.Value = TotalCountDown.Maximum
     End Sub
 
-    Private mbMyFlag As Boolean
+    Private mbBusy As Boolean
     Private Sub mceGuess_MCEClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles mceGuess.MCEClick
         ' A pressed player number from 1 to iPlayerCount makes that player the one who answers.
         If iKeyNumber > 0 And iKeyNumber <= iPlayerCount Then
@@ -243,12 +243,12 @@ Public Class frmBonusCoverGame
         End If
 
         ' Blocks re-entry while the modal dialogs and wait loops below pump messages.
-        If mbMyFlag = True Then
+        If mbBusy = True Then
             Exit Sub
         End If
 
         ' Set flag indicating that function is "busy."
-        mbMyFlag = True
+        mbBusy = True
 
         timerMemoryHide.Stop()
         timerTotalCountDown.Stop()
@@ -306,7 +306,7 @@ Public Class frmBonusCoverGame
         ' Forces a full reset on the next Load, and the next guess is heard again.
         bFormloaded = False
         bReset = True
-        mbMyFlag = False
+        mbBusy = False
         HideBonusGame()
     End Sub
     Public Sub ShowFullPic()

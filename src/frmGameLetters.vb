@@ -1,8 +1,8 @@
 Imports WMPLib
 
 Public Class frmGameLetters
-    Dim xR() As Integer
-    Dim x As Integer
+    Dim iRevealOrder() As Integer
+    Dim iRevealed As Integer
     Dim iPointsOff As Double = 0
     Dim iPointsOffset As Double = 0
 
@@ -11,7 +11,7 @@ Public Class frmGameLetters
 
     Dim bMixLetters As Boolean = False
 
-    Dim Player2 As WindowsMediaPlayer = New WindowsMediaPlayerClass
+    Dim MusicPlayer As WindowsMediaPlayer = New WindowsMediaPlayerClass
 
     Public Property MixLetters() As Boolean
         Get
@@ -48,8 +48,9 @@ Public Class frmGameLetters
 
         End While
 
-        ' xR gives the order in which tile indices are revealed; ShowLetter reads it through x.
-        xR = RandomNumbers(sAnswer.Length - 1, 0, sAnswer.Length, True)
+        ' iRevealOrder gives the order in which tile indices are revealed; ShowLetter reads it
+        ' through iRevealed.
+        iRevealOrder = RandomNumbers(sAnswer.Length - 1, 0, sAnswer.Length, True)
 
         ' Reveals every character in about 30 seconds, e.g. 20 characters gives a 1500 ms tick.
         LetterTimer.Interval = CInt(30000 / sAnswer.Length)
@@ -66,15 +67,15 @@ Public Class frmGameLetters
         LetterTimer.Start()
 
         Try
-            Player2.settings.volume = 25
+            MusicPlayer.settings.volume = 25
 
             If CInt(Rnd() * 2) = 1 Then
-                Player2.URL = Application.StartupPath & "\sounds\missionimpossiblesample.wma"
+                MusicPlayer.URL = Application.StartupPath & "\sounds\missionimpossiblesample.wma"
             Else
-                Player2.URL = Application.StartupPath & "\sounds\popcornsample.wma"
+                MusicPlayer.URL = Application.StartupPath & "\sounds\popcornsample.wma"
             End If
 
-            Player2.controls.play()
+            MusicPlayer.controls.play()
         Catch ex As Exception
 
         End Try
@@ -85,7 +86,7 @@ Public Class frmGameLetters
 
         Dim iLetter As Integer
         Dim x0, y0 As Integer
-        Dim lowest As Integer = 0
+        Dim iRowStart As Integer = 0
         x0 = -73
         y0 = 100
 
@@ -95,13 +96,13 @@ Public Class frmGameLetters
 
             With lblArr
                 .UseMnemonic = False
-                .Name = "Letter" & xR(iLetter).ToString
+                .Name = "Letter" & iRevealOrder(iLetter).ToString
                 .BackColor = Color.PaleTurquoise
                 .Font = New Font("Tahoma", 12, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                 .ForeColor = Color.DarkBlue
 
 
-                .Text = sTest(xR(iLetter)).ToString.ToUpper & " " & xR(iLetter).ToString
+                .Text = sTest(iRevealOrder(iLetter)).ToString.ToUpper & " " & iRevealOrder(iLetter).ToString
 
                 .Tag = iLetter.ToString
 
@@ -110,7 +111,7 @@ Public Class frmGameLetters
                 If (Me.Width - x0) < 98 Then
                     x0 = 25
                     y0 = y0 + 120
-                    lowest = iLetter
+                    iRowStart = iLetter
                     If y0 > Me.Height - 100 Then
                         Return False
                     End If
@@ -140,7 +141,7 @@ Public Class frmGameLetters
 
         Dim iLetter As Integer
         Dim x0, y0 As Integer
-        Dim lowest As Integer = 0
+        Dim iRowStart As Integer = 0
         ' Starting at -73 puts the first tile at 25 after the first 98 px step.
         x0 = -73
         y0 = 100
@@ -181,10 +182,10 @@ Public Class frmGameLetters
             ' that word, at about 100 px per character from the row start, would pass the form
             ' width.
             Dim iSpacePosition As Integer = (sTest & " ").IndexOf(" ", iLetter) 'add a space in case there are
-            If ((iSpacePosition - lowest) * 100 > Me.Width) Or (Me.Width - x0 < 98) Then
+            If ((iSpacePosition - iRowStart) * 100 > Me.Width) Or (Me.Width - x0 < 98) Then
                 x0 = 25
                 y0 = y0 + 120
-                lowest = iLetter
+                iRowStart = iLetter
 
                 ' Too many rows: remove the tiles added so far and return False so the caller can
                 ' try another song. The current tile has not been added yet.
@@ -219,13 +220,13 @@ Public Class frmGameLetters
     Public Sub ShowLetter()
 
         Dim c As Integer
-        If x < sAnswer.Length Then
+        If iRevealed < sAnswer.Length Then
             iPointsOffset += iPointsOff
             If iPointsOffset > iAnswerPoints Then iPointsOffset = iAnswerPoints
             ' After a buzz the points label stays at the value fixed when the player buzzed.
             If Not bDeliberateUserAnswer Then lblPoints.MCELabelButtonCaption = CInt(iAnswerPoints - iPointsOffset).ToString & " Points"
-            c = xR(x)
-            x += 1
+            c = iRevealOrder(iRevealed)
+            iRevealed += 1
 
         Else
 
@@ -287,9 +288,9 @@ Public Class frmGameLetters
     End Sub
 
     Public Sub ShowJury()
-        Dim frmAnswerX As New frmAnswerJury
-        frmAnswerX.NegativePoints = True
-        frmAnswerX.ShowDialog()
+        Dim frmJury As New frmAnswerJury
+        frmJury.NegativePoints = True
+        frmJury.ShowDialog()
 
     End Sub
 
@@ -306,7 +307,7 @@ Public Class frmGameLetters
         Dim dateTargetTime As DateTime = Now.AddSeconds(1)
 
         mcebtnShow.Visible = False
-        Player2.controls.stop()
+        MusicPlayer.controls.stop()
         GamePlay.PlaySampleUntimed(False)
 
         ' Wait one second while still pumping messages so the form keeps painting.
@@ -361,7 +362,7 @@ Public Class frmGameLetters
 
         If CountDown.Value = 0 Then
             countdownTimer.Stop()
-            Player2.controls.stop()
+            MusicPlayer.controls.stop()
 
             If Not bDeliberateUserAnswer Then
                 bShow = False
@@ -380,7 +381,7 @@ Public Class frmGameLetters
     End Sub
 
     Private Sub mcebtnShow_MCEClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mcebtnShow.MCEClick
-        Player2.controls.stop()
+        MusicPlayer.controls.stop()
         countdownTimer.Stop()
         Me.CountDown.Visible = False
         bShow = True

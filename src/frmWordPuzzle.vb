@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class frmWordPuzzle
     Dim sMashupQuestion As String = ""
-    Dim xR() As Integer
+    Dim iLetterOrder() As Integer
     Dim x As Integer
     Dim iPointsOffset As Double = 0
     Dim bDeliberateUserAnswer As Boolean = False
@@ -313,74 +313,74 @@ Public Class frmWordPuzzle
         CountDown.Value = CountDown.Maximum
     End Sub
     Public Function DrawTitle(ByVal sTest As String) As Boolean     'Returns true if successful
-        Dim rtb As System.Windows.Forms.Label
-        Dim lold As Integer = 0
+        Dim lblLetter As System.Windows.Forms.Label
+        Dim iRowStart As Integer = 0
         ' Starting at -73 puts the first tile at 25 (-73 + 98), the same left margin used after a
         ' line wrap.
         Dim iLeft As Integer = -73
         Dim iTop As Integer = Me.lblExplain.Top + Me.lblExplain.Height
-        ' xR holds indices into sTest. They are consumed in order to decide which letter each tile
-        ' shows.
-        xR = RandomNumbers(sTest.Length - 1, 0, sTest.Length, True)
-        Dim i As Integer, skip As Integer
-        Dim str As String
-        Dim seqPtr As Integer = 0
+        ' iLetterOrder holds indices into sTest. They are consumed in order to decide which letter
+        ' each tile shows.
+        iLetterOrder = RandomNumbers(sTest.Length - 1, 0, sTest.Length, True)
+        Dim i As Integer, iSpacePosition As Integer
+        Dim sLetter As String
+        Dim iOrderPosition As Integer = 0
 
         ReDim bSquares(sTest.Length - 1)
         For rowpos As Integer = 0 To sTest.Length - 1
             bSquares(rowpos) = True
-            rtb = New System.Windows.Forms.Label
-            rtb.UseMnemonic = False    ' Disable ampersand shortcut keys
-            rtb.Name = "Letter" & rowpos.ToString()
-            rtb.BackColor = Color.Red
-            rtb.Font = New Font("Tahoma", 72, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-            rtb.ForeColor = Color.White
+            lblLetter = New System.Windows.Forms.Label
+            lblLetter.UseMnemonic = False    ' Disable ampersand shortcut keys
+            lblLetter.Name = "Letter" & rowpos.ToString()
+            lblLetter.BackColor = Color.Red
+            lblLetter.Font = New Font("Tahoma", 72, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            lblLetter.ForeColor = Color.White
 
             ' A space becomes a hidden 30-pixel gap, and a hyphen or apostrophe stays in place
             ' already solved. Neither is ever playable.
             If sTest.Chars(rowpos) = " " Then
-                rtb.Visible = False
-                rtb.Text = " "
+                lblLetter.Visible = False
+                lblLetter.Text = " "
                 iLeft = iLeft + 30
                 bSquares(rowpos) = False
             ElseIf sTest.Chars(rowpos) = "-" Or sTest.Chars(rowpos) = "'" Then
-                rtb.Text = sTest.ToUpper.Chars(rowpos)
+                lblLetter.Text = sTest.ToUpper.Chars(rowpos)
                 iLeft = iLeft + 98
-                rtb.BackColor = Color.Green
+                lblLetter.BackColor = Color.Green
                 bSquares(rowpos) = False
             Else
                 ' Skips indices that point at a space, hyphen or apostrophe, so only letters are
                 ' shuffled across the letter tiles.
                 Do
-                    str = sTest.Chars(xR(seqPtr)).ToString.ToUpper
-                    seqPtr = seqPtr + 1
-                Loop Until str <> " " And str <> "-" And str <> "'"
-                rtb.Text = str
-                rtb.Tag = xR(seqPtr - 1)
+                    sLetter = sTest.Chars(iLetterOrder(iOrderPosition)).ToString.ToUpper
+                    iOrderPosition = iOrderPosition + 1
+                Loop Until sLetter <> " " And sLetter <> "-" And sLetter <> "'"
+                lblLetter.Text = sLetter
+                lblLetter.Tag = iLetterOrder(iOrderPosition - 1)
                 ' A letter that landed on its own position is already solved and does not count.
-                If rtb.Name = "Letter" & rtb.Tag.ToString Then
+                If lblLetter.Name = "Letter" & lblLetter.Tag.ToString Then
                     'Already a correct letter. Square does not count
-                    rtb.BackColor = Color.Green
+                    lblLetter.BackColor = Color.Green
                     bSquares(rowpos) = False
                 End If
                 iLeft = iLeft + 98
             End If
 
-            ' skip is the index of the next space, found via the appended space even in the last
-            ' word. Example: the line starts at 0 and the next space is at 11, so 11 * 100 = 1100
-            ' > 1013 and the tiles wrap.
-            skip = (sTest & " ").IndexOf(" ", rowpos)
-            If ((skip - lold) * 100 > Me.Width) Or (Me.Width - iLeft < 98) Then
+            ' iSpacePosition is the index of the next space, found via the appended space even in the
+            ' last word. Example: the line starts at 0 and the next space is at 11, so 11 * 100 =
+            ' 1100 > 1013 and the tiles wrap.
+            iSpacePosition = (sTest & " ").IndexOf(" ", rowpos)
+            If ((iSpacePosition - iRowStart) * 100 > Me.Width) Or (Me.Width - iLeft < 98) Then
                 iLeft = 25
                 iTop = iTop + 120
-                lold = rowpos
+                iRowStart = rowpos
                 'check for bottom coming up
                 If iTop > Me.Height - 150 Then
                     ' The current tile has not been added yet, so only tiles 0 to rowpos - 1 are
                     ' removed before returning False.
                     For i = 0 To rowpos - 1
-                        rtb = GetControlByName("Letter" & i.ToString())
-                        Me.Controls.Remove(rtb)
+                        lblLetter = GetControlByName("Letter" & i.ToString())
+                        Me.Controls.Remove(lblLetter)
                         Application.DoEvents()
                     Next
                     'don't show the whole word if when creating the sentence, 
@@ -389,13 +389,13 @@ Public Class frmWordPuzzle
                 End If
             End If
 
-            rtb.TabIndex = rowpos
-            rtb.TextAlign = ContentAlignment.MiddleCenter
-            rtb.Location = New Point(iLeft, iTop)
-            rtb.Size = New Size(96, 112)
-            rtb.BorderStyle = BorderStyle.FixedSingle
-            rtb.BringToFront()
-            Me.Controls.Add(rtb)
+            lblLetter.TabIndex = rowpos
+            lblLetter.TextAlign = ContentAlignment.MiddleCenter
+            lblLetter.Location = New Point(iLeft, iTop)
+            lblLetter.Size = New Size(96, 112)
+            lblLetter.BorderStyle = BorderStyle.FixedSingle
+            lblLetter.BringToFront()
+            Me.Controls.Add(lblLetter)
             Application.DoEvents()
         Next
         ' Int(Rnd() * Length - 1) + 1 lies in 0 to Length - 1. The draw repeats until it hits an
@@ -403,8 +403,8 @@ Public Class frmWordPuzzle
         Do
             MagicSquare = Int(Rnd() * sTest.Length - 1) + 1
         Loop While bSquares(MagicSquare) = False
-        rtb = GetControlByName("Letter" & MagicSquare.ToString)
-        rtb.BackColor = Color.Yellow
+        lblLetter = GetControlByName("Letter" & MagicSquare.ToString)
+        lblLetter.BackColor = Color.Yellow
         Return True
     End Function
     ''' <summary>
@@ -413,10 +413,10 @@ Public Class frmWordPuzzle
     ''' </summary>
     Public Sub Swap(ByVal Letter1 As System.Windows.Forms.Control, ByVal letter2 As System.Windows.Forms.Control, Optional ByVal bFast As Boolean = False)
         Dim oldFont As Font = Letter1.Font
-        Dim l As String
-        Dim ti As Integer
-        l = letter2.Text
-        ti = letter2.Tag
+        Dim sText As String
+        Dim iTag As Integer
+        sText = letter2.Text
+        iTag = letter2.Tag
         Letter1.BackColor = Color.DarkBlue
         letter2.BackColor = Color.LightGreen
 
@@ -431,8 +431,8 @@ Public Class frmWordPuzzle
         'Swap Text and Tag
         letter2.Text = Letter1.Text
         letter2.Tag = Letter1.Tag
-        Letter1.Text = l
-        Letter1.Tag = ti.ToString
+        Letter1.Text = sText
+        Letter1.Tag = iTag.ToString
         For size As Single = 6 To oldFont.SizeInPoints
             Letter1.Font = New Font(oldFont.FontFamily, size)
             letter2.Font = New Font(oldFont.FontFamily, size)
