@@ -353,8 +353,7 @@ Public Class frmBonusCoverGame
 
         ' Only the end of the all-players phase clears the flags. A normal hide keeps the board
         ' for the next turn.
-        If bFinishNow = False Then
-        Else
+        If bFinishNow = True Then
             Me.bFinishNow = False
             Me.bFormloaded = False
         End If
