@@ -57,8 +57,7 @@ Module GamePlay
 
         For i = 1 To 1
             ShowBackground()
-            ' 0 means all players, so no points figure is shown and GameLetters adds nothing to a
-            ' score.
+            ' 0 means all players, so no points figure is shown unless a player buzzes in by number.
             iCurrentPlayer = 0 'all players
             PlayersReady("Bonus: Letter Boxes", "All Players", "Guess the artist and title. Get Ready...", False)
             ShowBackground()
@@ -314,16 +313,13 @@ Module GamePlay
         sQuestion = "Guess the artist and songtitle"
         sAnswer = scurrentSongArtist & " - " & sCurrentSongTitle
         iAnswerPoints = 50
-        ' The dialog may change iAnswerPoints. The result and score use the value left after it
-        ' closes.
+        ' The dialog may change iAnswerPoints, and its jury scores the answering player. The result
+        ' uses the value left after it closes.
         frmGameLetters.ShowDialog()
         If iAnswerPoints > 0 Then
             sAnswerResult = "Correct!"
         Else
             sAnswerResult = "Wrong!"
-        End If
-        If iCurrentPlayer > 0 Then
-            iPlayersScore(iCurrentPlayer - 1) += iAnswerPoints
         End If
     End Sub
     ''' <summary>
@@ -470,8 +466,7 @@ Module GamePlay
                 sAnswerResult = "Wrong!"
         End Select
 
-        ' Unlike GameLetters, this always adds to the current player, so iCurrentPlayer must be 1
-        ' or more here.
+        ' This always adds to the current player, so iCurrentPlayer must be 1 or more here.
         iPlayersScore(iCurrentPlayer - 1) += iAnswerPoints
         If iSpeedFactor > 0 Then
             sAnswerExtraInfo = "Too fast by " & iSpeedFactor.ToString & "%"

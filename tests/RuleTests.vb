@@ -81,6 +81,33 @@ Public Class RuleTests
     End Function
 
     <Fact>
+    Public Sub LetterBoxesScoreAKeyNamedBuzzOnce()
+        SetPlayers("Ann", "Bob")
+        iCurrentPlayer = 0
+        CreatePlayList()
+        NewSong()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim letters As frmGameLetters = Application.OpenForms.OfType(Of frmGameLetters)().FirstOrDefault()
+                                   Dim jury As frmAnswerJury = Application.OpenForms.OfType(Of frmAnswerJury)().FirstOrDefault()
+                                   If jury IsNot Nothing AndAlso jury.Visible Then
+                                       timer.Stop()
+                                       jury.mcebtnCorrect.InvokeMCEClick()
+                                   ElseIf letters IsNot Nothing AndAlso letters.mcebtnGuess.Visible Then
+                                       PressKey(letters.mcebtnGuess, Keys.D1)
+                                       letters.mcebtnShow.InvokeMCEClick()
+                                   End If
+                               End Sub
+        timer.Start()
+        Using Watchdog(60)
+            GameLetters()
+        End Using
+        Assert.Equal(1, iCurrentPlayer)
+        Assert.InRange(iAnswerPoints, 1, 50)
+        Assert.Equal({iAnswerPoints, 0}, iPlayersScore.Take(2))
+    End Sub
+
+    <Fact>
     Public Sub FixSpeedIsWonAtNormalSpeedAndScoredInBands()
         Dim startRate As Double
         Dim points As Integer = FixSpeed(Sub(screen)
